@@ -14,15 +14,15 @@ namespace WindowsApplication16
     using System.Xml.Schema;
 
     /// <summary>
-    /// Typed data set for one table, "Table", holding a text column "rest" and an auto-numbered key
+    /// Typed data set for one table, "Tabella1", holding a text column "rest" and an auto-numbered key
     /// "ID".
     /// </summary>
     [DesignerCategory("code"), DebuggerStepThrough, Serializable, ToolboxItem(true)]
-    public class DataSet21 : DataSet
+    public class DataSet16 : DataSet
     {
         private _TableDataTable table_Table;
 
-        public DataSet21()
+        public DataSet16()
         {
             this.InitClass();
             CollectionChangeEventHandler handler = new CollectionChangeEventHandler(this.SchemaChanged);
@@ -30,7 +30,7 @@ namespace WindowsApplication16
             this.Relations.CollectionChanged += handler;
         }
 
-        protected DataSet21(SerializationInfo info, StreamingContext context)
+        protected DataSet16(SerializationInfo info, StreamingContext context)
         {
             // The schema string stored at serialization time drives reconstruction; when it is
             // absent, the fixed schema from InitClass is built instead.
@@ -39,9 +39,9 @@ namespace WindowsApplication16
             {
                 DataSet set = new DataSet();
                 set.ReadXmlSchema(new XmlTextReader(new StringReader(xmlSchema)));
-                if (set.Tables["Table"] != null)
+                if (set.Tables["Tabella1"] != null)
                 {
-                    this.Tables.Add(new _TableDataTable(set.Tables["Table"]));
+                    this.Tables.Add(new _TableDataTable(set.Tables["Tabella1"]));
                 }
                 this.DataSetName = set.DataSetName;
                 this.Prefix = set.Prefix;
@@ -72,18 +72,18 @@ namespace WindowsApplication16
 
         public override DataSet Clone()
         {
-            // The base clone creates a new DataSet21 whose typed field does not point at the
+            // The base clone creates a new DataSet16 whose typed field does not point at the
             // copied table until InitVars runs.
-            DataSet21 set = (DataSet21) base.Clone();
+            DataSet16 set = (DataSet16) base.Clone();
             set.InitVars();
             return set;
         }
 
         private void InitClass()
         {
-            this.DataSetName = "DataSet21";
+            this.DataSetName = "DataSet16";
             this.Prefix = "";
-            this.Namespace = "http://www.tempuri.org/DataSet21.xsd";
+            this.Namespace = "http://www.tempuri.org/DataSet16.xsd";
             // The locale is fixed here and affects sorting, comparisons and parsing within the
             // data set.
             this.Locale = new CultureInfo("it-IT");
@@ -95,9 +95,9 @@ namespace WindowsApplication16
 
         internal void InitVars()
         {
-            // The cast throws if a plain DataTable named "Table" was added in place of the typed
+            // The cast throws if a plain DataTable named "Tabella1" was added in place of the typed
             // one.
-            this.table_Table = (_TableDataTable) this.Tables["Table"];
+            this.table_Table = (_TableDataTable) this.Tables["Tabella1"];
             if (this.table_Table != null)
             {
                 this.table_Table.InitVars();
@@ -122,11 +122,11 @@ namespace WindowsApplication16
             this.Reset();
             DataSet set = new DataSet();
             set.ReadXml(reader);
-            // If the incoming XML has no table named "Table", nothing is added and InitVars leaves
+            // If the incoming XML has no table named "Tabella1", nothing is added and InitVars leaves
             // the typed field null.
-            if (set.Tables["Table"] != null)
+            if (set.Tables["Tabella1"] != null)
             {
-                this.Tables.Add(new _TableDataTable(set.Tables["Table"]));
+                this.Tables.Add(new _TableDataTable(set.Tables["Tabella1"]));
             }
             this.DataSetName = set.DataSetName;
             this.Prefix = set.Prefix;
@@ -142,13 +142,13 @@ namespace WindowsApplication16
         /// These overrides keep the designer from emitting code for the table and relations, which
         /// the constructor already creates.
         /// </summary>
-        private bool ShouldSerialize_Table()
+        private bool ShouldSerializeTabella1()
         {
             return false;
         }
 
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Content), Browsable(false)]
-        public _TableDataTable _Table
+        public _TableDataTable Tabella1
         {
             get
             {
@@ -167,7 +167,7 @@ namespace WindowsApplication16
         }
 
         /// <summary>
-        /// Only removals matter here: a removed "Table" must not stay cached, and InitVars sets the
+        /// Only removals matter here: a removed "Tabella1" must not stay cached, and InitVars sets the
         /// field to null when it is gone.
         /// </summary>
         private void SchemaChanged(object sender, CollectionChangeEventArgs e)
@@ -248,7 +248,7 @@ namespace WindowsApplication16
                 }
             }
 
-            internal _TableDataTable() : base("Table")
+            internal _TableDataTable() : base("Tabella1")
             {
                 this.InitClass();
             }
@@ -519,10 +519,10 @@ namespace WindowsApplication16
             /// <summary>
             /// Carries the typed row and the action that triggered the row event.
             /// </summary>
-            private DataSet21._TableRow eventRow;
+            private DataSet16._TableRow eventRow;
             private DataRowAction eventAction;
 
-            public _TableRowChangeEvent(DataSet21._TableRow row, DataRowAction action)
+            public _TableRowChangeEvent(DataSet16._TableRow row, DataRowAction action)
             {
                 this.eventRow = row;
                 this.eventAction = action;
@@ -536,7 +536,7 @@ namespace WindowsApplication16
                 }
             }
 
-            public DataSet21._TableRow Row
+            public DataSet16._TableRow Row
             {
                 get
                 {
