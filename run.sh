@@ -1,0 +1,20 @@
+#!/usr/bin/env bash
+# Builds the program and starts it under Mono from the working folder run/ (kept out of git), laid
+# out so that MONO_IOMAP=all finds the program's own paths C:\Allstore\... under it.
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build 001_WindowsApplication16/src -c Release -nologo -v q
+out=001_WindowsApplication16/src/bin/Release/net48
+allstore="run/C:/Allstore"
+mkdir -p "$allstore/bin"
+for file in "$out"/*; do
+    # all.dat ships empty; a key the user wrote into the copy stays.
+    if [ "$(basename "$file")" != all.dat ] || [ ! -f "$allstore/bin/all.dat" ]; then
+        cp -r "$file" "$allstore/bin/"
+    fi
+done
+for db in archivio db2; do
+    [ -f "$allstore/$db.mdb" ] || sqlite3 "$allstore/$db.mdb" < "001_WindowsApplication16/src/$db.sql"
+done
+cd run
+MONO_IOMAP=all exec mono "C:/Allstore/bin/WindowsApplication16.exe"
