@@ -87,4 +87,74 @@ Partial Public Class Form3
     Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
 
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        Dim objForm1 As New Form1
+        objForm1.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel7_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
+        Dim objForm11 As New Form11
+        objForm11.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel3_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
+        Dim objForm2 As New DataForm2
+        objForm2.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel4_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
+        Dim objForm3 As New DataForm3
+        objForm3.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel5_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel5.LinkClicked
+        Dim objForm6 As New DataForm6
+        objForm6.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel9_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
+        Dim objForm20 As New DataForm20
+        objForm20.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel8_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
+        Dim objForm80 As New DataForm80
+        objForm80.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
+        Dim objForm4 As New DataForm4
+        objForm4.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel13_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
+        Dim objForm17 As New Info
+        objForm17.ShowDialog()
+    End Sub
+
+    Private Sub LinkLabel6_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
+        Me.Close()
+    End Sub
+
+    Private Sub LinkLabel11_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked, LinkLabel15.LinkClicked
+        MsgBox("Ricerca: trova i documenti archiviati per categoria o per destinatario e li apre." & vbCrLf & _
+            "Aggiunte: inserisce nuove categorie, nuovi destinatari e nuovi records in archivio." & vbCrLf & _
+            "Cancellazioni: elimina categorie, destinatari e records dall'archivio." & vbCrLf & _
+            "Help: ordine della versione integrale, licenza, aiuto e informazioni.", MsgBoxStyle.Information, "Aiuto")
+    End Sub
+
+    ' Link 14 is shown only to a registered copy, link 12 only to an unregistered one.
+    Private Sub LinkLabel14_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel14.LinkClicked
+        MsgBox(Label3.Text, MsgBoxStyle.Information, "Licenza")
+    End Sub
+
+    Private Sub LinkLabel12_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
+        MsgBox("Versione non registrata: l'archivio può contenere al massimo 50 records." & vbCrLf & _
+            "Per la chiave di registrazione indicare l'ID " & Label1.Text, MsgBoxStyle.Information, "Licenza")
+    End Sub
+
+    Private Sub LinkLabel10_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
+        MsgBox("Per ordinare la versione integrale indicare l'ID " & Label1.Text, MsgBoxStyle.Information, "Ordina la versione integrale")
+    End Sub
+
 End Class

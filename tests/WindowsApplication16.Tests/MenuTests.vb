@@ -35,3 +35,28 @@ Public Class MenuTests
                    End Sub)
     End Sub
 End Class
+
+''' <summary>Form3's links, each clicked on the menu as Main creates it.</summary>
+Public Class MenuLinkTests
+
+    <Fact>
+    Public Sub EachLinkOpensItsFormAndEsciClosesTheMenu()
+        NewWorkingFolder()
+        Dim titles As New Dictionary(Of String, String) From {
+            {"LinkLabel1", "Ricerca per categoria"}, {"LinkLabel2", "Cancellazione records Archivio"},
+            {"LinkLabel3", "Aggiungi Categoria"}, {"LinkLabel4", "Aggiungi Destinatario"},
+            {"LinkLabel5", "Aggiunta records Archivio"}, {"LinkLabel7", "Ricerca per destinatario"},
+            {"LinkLabel8", "Cancella Destinatario"}, {"LinkLabel9", "Cancella Categoria"},
+            {"LinkLabel13", "Info"}}
+        OnUiThread(Sub()
+                       Dim menu As New Form3
+                       menu.Show()
+                       For Each link As KeyValuePair(Of String, String) In titles
+                           Dim seen As List(Of String) = Answering(Sub() ClickLink(Find(Of LinkLabel)(menu, link.Key)))
+                           Assert.Equal(link.Value, seen.Last())
+                       Next
+                       ClickLink(Find(Of LinkLabel)(menu, "LinkLabel6"))
+                       Assert.True(menu.IsDisposed)
+                   End Sub)
+    End Sub
+End Class
