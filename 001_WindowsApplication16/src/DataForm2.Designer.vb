@@ -59,7 +59,7 @@ Partial Public Class DataForm2
         'OleDbConnection1
         '
         Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password="""";User ID=Admin;Data Source=C" & _
-        ":\Velderex\archivio.mdb;Mode=Share Deny None;Extended Properties="""";Jet OLEDB:Sy" & _
+        ":\Allstore\archivio.mdb;Mode=Share Deny None;Extended Properties="""";Jet OLEDB:Sy" & _
         "stem database="""";Jet OLEDB:Registry Path="""";Jet OLEDB:Database Password=YOUR_DB_" & _
         "PASSWORD;Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mode=1;Jet OLEDB:Gl" & _
         "obal Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet OLEDB:New Databa" & _

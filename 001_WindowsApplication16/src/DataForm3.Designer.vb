@@ -59,7 +59,7 @@ Partial Public Class DataForm3
 		'
 		'OleDbConnection1
 		'
-		Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password=""""" & ";User ID=Admin;Data Source=C:\Velderex\archivio.mdb;Mode=Share Deny None;Extended Pr" & _
+		Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password=""""" & ";User ID=Admin;Data Source=C:\Allstore\archivio.mdb;Mode=Share Deny None;Extended Pr" & _
 		"operties=""""" & ";Jet OLEDB:System database="""";Jet OLEDB:Registry Path="""";Jet OLEDB:Database Pa" & _
 		"ssword=YOUR_DB_PASSWORD;Jet OLEDB:Engine Type=5;Jet OLEDB:Database Locking Mod" & _
 		"e=1;Jet OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transactions=1;Jet" & _

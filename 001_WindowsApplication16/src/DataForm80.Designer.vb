@@ -43,7 +43,7 @@ Partial Class DataForm80
         'OleDbConnection1
         '
         Me.OleDbConnection1.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Password=""""" & _
-            ";User ID=Admin;Data Source=C:\Velderex\archivio.mdb;Mode=Share Deny None;Extended" & _
+            ";User ID=Admin;Data Source=C:\Allstore\archivio.mdb;Mode=Share Deny None;Extended" & _
             " Properties="""";Jet OLEDB:System database="""";Jet OLEDB:Registry Path="""";Jet OLEDB:Da" & _
             "tabase Password=<DATABASE_PASSWORD>;Jet OLEDB:Engine Type=5;Jet OLEDB:Database Loc" & _
             "king Mode=1;Jet OLEDB:Global Partial Bulk Ops=2;Jet OLEDB:Global Bulk Transaction" & _
