@@ -292,8 +292,8 @@ Partial Class DataForm6
         'ComboBox1
         '
         Me.ComboBox1.AccessibleRole = System.Windows.Forms.AccessibleRole.None
-        Me.ComboBox1.DataSource = Me.a151
-        Me.ComboBox1.DisplayMember = "Categoria.Categoria"
+        Me.ComboBox1.DataSource = Me.a151.Tables("Categoria")
+        Me.ComboBox1.DisplayMember = "Categoria"
         Me.ComboBox1.Location = New System.Drawing.Point(112, 8)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(512, 21)
@@ -307,8 +307,8 @@ Partial Class DataForm6
         '
         'ComboBox2
         '
-        Me.ComboBox2.DataSource = Me.a152
-        Me.ComboBox2.DisplayMember = "Destinatario.Destinatario"
+        Me.ComboBox2.DataSource = Me.a152.Tables("Destinatario")
+        Me.ComboBox2.DisplayMember = "Destinatario"
         Me.ComboBox2.Location = New System.Drawing.Point(112, 40)
         Me.ComboBox2.Name = "ComboBox2"
         Me.ComboBox2.Size = New System.Drawing.Size(512, 21)

@@ -140,13 +140,13 @@ Partial Public Class Form1
         '
         'ComboBox1
         '
-        Me.ComboBox1.DataSource = Me.a2
-        Me.ComboBox1.DisplayMember = "Categoria.Categoria"
+        Me.ComboBox1.DataSource = Me.a2.Tables("Categoria")
+        Me.ComboBox1.DisplayMember = "Categoria"
         Me.ComboBox1.Location = New System.Drawing.Point(24, 40)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(480, 21)
         Me.ComboBox1.TabIndex = 8
-        Me.ComboBox1.ValueMember = "Categoria.Categoria"
+        Me.ComboBox1.ValueMember = "Categoria"
         '
         'a2
         '
@@ -188,8 +188,8 @@ Partial Public Class Form1
         '
         'ListBox2
         '
-        Me.ListBox2.DataSource = Me.a
-        Me.ListBox2.DisplayMember = "Archivio.Locazione"
+        Me.ListBox2.DataSource = Me.a.Tables("Archivio")
+        Me.ListBox2.DisplayMember = "Locazione"
         Me.ListBox2.Location = New System.Drawing.Point(296, 8)
         Me.ListBox2.Name = "ListBox2"
         Me.ListBox2.Size = New System.Drawing.Size(320, 30)
@@ -203,8 +203,8 @@ Partial Public Class Form1
         '
         'ListBox1
         '
-        Me.ListBox1.DataSource = Me.a
-        Me.ListBox1.DisplayMember = "Archivio.Destinatario"
+        Me.ListBox1.DataSource = Me.a.Tables("Archivio")
+        Me.ListBox1.DisplayMember = "Destinatario"
         Me.ListBox1.Location = New System.Drawing.Point(24, 104)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(232, 95)
@@ -212,7 +212,7 @@ Partial Public Class Form1
         '
         'RichTextBox1
         '
-        Me.RichTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.a, "Archivio.Oggetto"))
+        Me.RichTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.a.Tables("Archivio"), "Oggetto"))
         Me.RichTextBox1.Location = New System.Drawing.Point(264, 104)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(240, 96)
@@ -274,7 +274,7 @@ Partial Public Class Form1
         'Label4
         '
         Me.Label4.BackColor = System.Drawing.SystemColors.Control
-        Me.Label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.a, "Archivio.Locazione"))
+        Me.Label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.a.Tables("Archivio"), "Locazione"))
         Me.Label4.Location = New System.Drawing.Point(24, 232)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(480, 16)

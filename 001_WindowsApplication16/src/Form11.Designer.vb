@@ -143,14 +143,14 @@ Partial Class Form11
         '
         'ComboBox1
         '
-        Me.ComboBox1.DataSource = Me.A30
-        Me.ComboBox1.DisplayMember = "Destinatario.Destinatario"
+        Me.ComboBox1.DataSource = Me.A30.Tables("Destinatario")
+        Me.ComboBox1.DisplayMember = "Destinatario"
         Me.ComboBox1.ForeColor = System.Drawing.SystemColors.WindowText
         Me.ComboBox1.Location = New System.Drawing.Point(24, 40)
         Me.ComboBox1.Name = "ComboBox1"
         Me.ComboBox1.Size = New System.Drawing.Size(480, 21)
         Me.ComboBox1.TabIndex = 8
-        Me.ComboBox1.ValueMember = "Categoria.Categoria"
+        Me.ComboBox1.ValueMember = "Destinatario"
         '
         'A30
         '
@@ -198,8 +198,8 @@ Partial Class Form11
         '
         'ListBox2
         '
-        Me.ListBox2.DataSource = Me.a
-        Me.ListBox2.DisplayMember = "Archivio.Locazione"
+        Me.ListBox2.DataSource = Me.a.Tables("Archivio")
+        Me.ListBox2.DisplayMember = "Locazione"
         Me.ListBox2.Location = New System.Drawing.Point(296, 8)
         Me.ListBox2.Name = "ListBox2"
         Me.ListBox2.Size = New System.Drawing.Size(320, 30)
@@ -213,8 +213,8 @@ Partial Class Form11
         '
         'ListBox1
         '
-        Me.ListBox1.DataSource = Me.a
-        Me.ListBox1.DisplayMember = "Archivio.Categoria"
+        Me.ListBox1.DataSource = Me.a.Tables("Archivio")
+        Me.ListBox1.DisplayMember = "Categoria"
         Me.ListBox1.Location = New System.Drawing.Point(24, 96)
         Me.ListBox1.Name = "ListBox1"
         Me.ListBox1.Size = New System.Drawing.Size(240, 95)
@@ -222,7 +222,7 @@ Partial Class Form11
         '
         'RichTextBox1
         '
-        Me.RichTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.a, "Archivio.Oggetto"))
+        Me.RichTextBox1.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.a.Tables("Archivio"), "Oggetto"))
         Me.RichTextBox1.Location = New System.Drawing.Point(272, 96)
         Me.RichTextBox1.Name = "RichTextBox1"
         Me.RichTextBox1.Size = New System.Drawing.Size(232, 96)
@@ -275,7 +275,7 @@ Partial Class Form11
         'Label4
         '
         Me.Label4.BackColor = System.Drawing.SystemColors.Control
-        Me.Label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.a, "Archivio.Locazione"))
+        Me.Label4.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.a.Tables("Archivio"), "Locazione"))
         Me.Label4.Location = New System.Drawing.Point(24, 224)
         Me.Label4.Name = "Label4"
         Me.Label4.Size = New System.Drawing.Size(480, 16)
