@@ -60,7 +60,7 @@ Public Class Form11
     End Function
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        If TextBox1.Text = "" Then
+        If ListBox1.Text = "" Then
             MsgBox("Devi prima effettuare una selezione")
             Exit Sub
         End If
