@@ -113,6 +113,24 @@ Public Module Harness
         Return seen
     End Function
 
+    ''' <summary>
+    ''' Two categories, two recipients and three archive records: Fatture has Rossi's and Bianchi's,
+    ''' Lettere has Rossi's.
+    ''' </summary>
+    Public Sub SeedArchive()
+        Sql("INSERT INTO Categoria VALUES ('Fatture'), ('Lettere')")
+        Sql("INSERT INTO Destinatario VALUES ('Bianchi'), ('Rossi')")
+        Sql("INSERT INTO Archivio (Categoria, Destinatario, Locazione, Oggetto) VALUES " &
+            "('Fatture', 'Rossi', 'C:\doc\f1.txt', 'Fattura uno'), ('Fatture', 'Bianchi', 'C:\doc\f2.txt', 'Fattura due'), " &
+            "('Lettere', 'Rossi', 'C:\doc\l1.txt', 'Lettera uno')")
+    End Sub
+
+    ''' <summary>The texts a list box or combo box shows.</summary>
+    Public Function ItemTexts(ByVal list As ListControl) As List(Of String)
+        Dim items As IList = If(TypeOf list Is ComboBox, CType(CType(list, ComboBox).Items, IList), CType(CType(list, ListBox).Items, IList))
+        Return items.Cast(Of Object)().Select(Function(item) list.GetItemText(item)).ToList()
+    End Function
+
     ''' <summary>The control of that name on the form.</summary>
     Public Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
         Return CType(form.Controls.Find(name, True)(0), T)
