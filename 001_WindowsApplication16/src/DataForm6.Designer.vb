@@ -194,7 +194,7 @@ Partial Class DataForm6
         '
         'editCategoria
         '
-        Me.editCategoria.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.obja150, "Archivio.Categoria"))
+        Me.editCategoria.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.obja150, "Archivio.Categoria", False, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editCategoria.Location = New System.Drawing.Point(136, 8)
         Me.editCategoria.Name = "editCategoria"
         Me.editCategoria.TabIndex = 5
@@ -202,7 +202,7 @@ Partial Class DataForm6
         '
         'editDestinatario
         '
-        Me.editDestinatario.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.obja150, "Archivio.Destinatario"))
+        Me.editDestinatario.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.obja150, "Archivio.Destinatario", False, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editDestinatario.Location = New System.Drawing.Point(136, 40)
         Me.editDestinatario.Name = "editDestinatario"
         Me.editDestinatario.TabIndex = 6
