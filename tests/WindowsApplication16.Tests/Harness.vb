@@ -131,6 +131,21 @@ Public Module Harness
         Return items.Cast(Of Object)().Select(Function(item) list.GetItemText(item)).ToList()
     End Function
 
+    ''' <summary>
+    ''' Types into a box as the user does: the box takes the focus, and its binding takes the text
+    ''' once the focus moves on.
+    ''' </summary>
+    Public Sub TypeInto(ByVal box As TextBox, ByVal text As String)
+        box.Focus()
+        box.Text = text
+    End Sub
+
+    ''' <summary>Clicks a button as the user does, the focus moving to it first.</summary>
+    Public Sub Press(ByVal button As Button)
+        button.Focus()
+        button.PerformClick()
+    End Sub
+
     ''' <summary>The control of that name on the form.</summary>
     Public Function Find(Of T As Control)(ByVal form As Form, ByVal name As String) As T
         Return CType(form.Controls.Find(name, True)(0), T)
