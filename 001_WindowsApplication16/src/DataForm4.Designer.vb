@@ -169,9 +169,9 @@ Partial Class DataForm4
         '
         Me.editCategoria.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.obja12, "Archivio.Categoria"))
         Me.editCategoria.Enabled = False
-        Me.editCategoria.Location = New System.Drawing.Point(112, 8)
+        Me.editCategoria.Location = New System.Drawing.Point(136, 8)
         Me.editCategoria.Name = "editCategoria"
-        Me.editCategoria.Size = New System.Drawing.Size(512, 20)
+        Me.editCategoria.Size = New System.Drawing.Size(488, 20)
         Me.editCategoria.TabIndex = 1
         Me.editCategoria.Text = ""
         '
@@ -186,9 +186,9 @@ Partial Class DataForm4
         '
         Me.editDestinatario.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.obja12, "Archivio.Destinatario"))
         Me.editDestinatario.Enabled = False
-        Me.editDestinatario.Location = New System.Drawing.Point(112, 40)
+        Me.editDestinatario.Location = New System.Drawing.Point(136, 40)
         Me.editDestinatario.Name = "editDestinatario"
-        Me.editDestinatario.Size = New System.Drawing.Size(512, 20)
+        Me.editDestinatario.Size = New System.Drawing.Size(488, 20)
         Me.editDestinatario.TabIndex = 3
         Me.editDestinatario.Text = ""
         '
@@ -203,10 +203,10 @@ Partial Class DataForm4
         '
         Me.editOggetto.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.obja12, "Archivio.Oggetto"))
         Me.editOggetto.Enabled = False
-        Me.editOggetto.Location = New System.Drawing.Point(112, 72)
+        Me.editOggetto.Location = New System.Drawing.Point(136, 72)
         Me.editOggetto.Multiline = True
         Me.editOggetto.Name = "editOggetto"
-        Me.editOggetto.Size = New System.Drawing.Size(512, 120)
+        Me.editOggetto.Size = New System.Drawing.Size(488, 120)
         Me.editOggetto.TabIndex = 5
         Me.editOggetto.Text = ""
         '
@@ -221,9 +221,9 @@ Partial Class DataForm4
         '
         Me.editLocazione.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.obja12, "Archivio.Locazione"))
         Me.editLocazione.Enabled = False
-        Me.editLocazione.Location = New System.Drawing.Point(112, 208)
+        Me.editLocazione.Location = New System.Drawing.Point(136, 208)
         Me.editLocazione.Name = "editLocazione"
-        Me.editLocazione.Size = New System.Drawing.Size(512, 20)
+        Me.editLocazione.Size = New System.Drawing.Size(488, 20)
         Me.editLocazione.TabIndex = 7
         Me.editLocazione.Text = ""
         '
