@@ -175,3 +175,19 @@ Public Class DeleteTests
                    End Sub)
     End Sub
 End Class
+
+''' <summary>A form started where the archive database is not.</summary>
+Public Class MissingDatabaseTests
+
+    <Fact>
+    Public Sub AddingRecordsWithoutTheDatabaseSaysItIsMissing()
+        NewWorkingFolder()
+        File.Delete("C:/Allstore/archivio.mdb")
+        OnUiThread(Sub()
+                       Dim form As New DataForm6
+                       Assert.Equal(New String() {"Database mancante o spostato"}, Answering(Sub() form.Show()))
+                       form.Close()
+                   End Sub)
+        Assert.False(File.Exists("C:/Allstore/archivio.mdb"))
+    End Sub
+End Class
