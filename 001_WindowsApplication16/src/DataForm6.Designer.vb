@@ -218,7 +218,7 @@ Partial Class DataForm6
         '
         'editLocazione
         '
-        Me.editLocazione.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.obja150, "Archivio.Locazione"))
+        Me.editLocazione.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.obja150, "Archivio.Locazione", False, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.editLocazione.Location = New System.Drawing.Point(112, 208)
         Me.editLocazione.Name = "editLocazione"
         Me.editLocazione.Size = New System.Drawing.Size(512, 20)

@@ -70,7 +70,8 @@ Public Class AddTests
                        Find(Of ComboBox)(form, "ComboBox1").SelectedIndex = 1
                        Find(Of ComboBox)(form, "ComboBox2").SelectedIndex = 0
                        TypeInto(Find(Of TextBox)(form, "editOggetto"), "Lettera due")
-                       TypeInto(Find(Of TextBox)(form, "editLocazione"), "C:\doc\l2.txt")
+                       ' As "Locazione File" does: the path is set by code, the box never has the focus.
+                       Find(Of TextBox)(form, "editLocazione").Text = "C:\doc\l2.txt"
                        Assert.Equal(New String() {"Continuare ad aggiungere"}, Answering(Sub() Press(Find(Of Button)(form, "btnUpdate")), "No"))
                        Assert.True(form.IsDisposed)
                    End Sub)
