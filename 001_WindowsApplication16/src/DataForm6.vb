@@ -25,6 +25,8 @@ Public Class DataForm6
             ' typed values are not dropped.
             BindingContext(obja150, "Archivio").EndCurrentEdit()
             BindingContext(obja150, "Archivio").AddNew()
+            ComboBox1.SelectedIndex = -1
+            ComboBox2.SelectedIndex = -1
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try

@@ -67,16 +67,20 @@ Public Class AddTests
                        Dim form As New DataForm6
                        Answering(Sub() form.Show())
                        Press(Find(Of Button)(form, "btnAdd"))
-                       Find(Of ComboBox)(form, "ComboBox1").SelectedIndex = 1
-                       Find(Of ComboBox)(form, "ComboBox2").SelectedIndex = 0
-                       TypeInto(Find(Of TextBox)(form, "editOggetto"), "Lettera due")
-                       ' As "Locazione File" does: the path is set by code, the box never has the focus.
-                       Find(Of TextBox)(form, "editLocazione").Text = "C:\doc\l2.txt"
-                       Assert.Equal(New String() {"Continuare ad aggiungere"}, Answering(Sub() Press(Find(Of Button)(form, "btnUpdate")), "No"))
+                       ' The second record picks the same items again, as after "Continuare ad aggiungere".
+                       For Each reply As String In New String() {"Yes", "No"}
+                           Find(Of ComboBox)(form, "ComboBox1").SelectedIndex = 1
+                           Find(Of ComboBox)(form, "ComboBox2").SelectedIndex = 0
+                           TypeInto(Find(Of TextBox)(form, "editOggetto"), "Lettera " & reply)
+                           ' As "Locazione File" does: the path is set by code, the box never has the focus.
+                           Find(Of TextBox)(form, "editLocazione").Text = "C:\doc\" & reply & ".txt"
+                           Assert.Equal(New String() {"Continuare ad aggiungere"}, Answering(Sub() Press(Find(Of Button)(form, "btnUpdate")), reply))
+                       Next
                        Assert.True(form.IsDisposed)
                    End Sub)
-        Assert.Equal("Lettere|Bianchi|C:\doc\l2.txt|Lettera due", Sql("SELECT Categoria, Destinatario, Locazione, Oggetto FROM Archivio ORDER BY ID").Last())
-        Assert.Equal(4, Sql("SELECT ID FROM Archivio").Count)
+        Assert.Equal(New String() {"Lettere|Bianchi|C:\doc\Yes.txt|Lettera Yes", "Lettere|Bianchi|C:\doc\No.txt|Lettera No"},
+                     Sql("SELECT Categoria, Destinatario, Locazione, Oggetto FROM Archivio ORDER BY ID").Skip(3))
+        Assert.Equal(5, Sql("SELECT ID FROM Archivio").Count)
     End Sub
 
     <Fact>
