@@ -67,6 +67,9 @@ Partial Public Class DataForm2
                     Me.BindingContext(obja9, "Categoria").CancelCurrentEdit()
                     obja9_PositionChanged()
                 End If
+                ' A row the database did not take stays pending, so it can be saved again or
+                ' discarded with No.
+                If obja9.HasChanges() Then Exit Sub
             End Try
             obja9_PositionChanged()
             Try

@@ -86,6 +86,9 @@ Partial Public Class DataForm3
                     BindingContext(obja10, "Destinatario").CancelCurrentEdit()
                     obja10_PositionChanged()
                 End If
+                ' A row the database did not take stays pending, so it can be saved again or
+                ' discarded with No.
+                If obja10.HasChanges() Then Exit Sub
             End Try
 
             obja10_PositionChanged()
@@ -99,8 +102,8 @@ Partial Public Class DataForm3
             obja10_PositionChanged()
         End If
 
-        ' Both branches return the form to browse mode. Save stays disabled until Add is pressed
-        ' again.
+        ' Both branches, but for a failed save, return the form to browse mode. Save stays
+        ' disabled until Add is pressed again.
         btnSalva.Enabled = False
         btnNavFirst.Visible = True
         btnNavPrev.Visible = True

@@ -29,6 +29,10 @@ Public Class AddTests
                        Answering(Sub() form.Show())
                        Press(Find(Of Button)(form, "btnAdd"))
                        TypeInto(Find(Of TextBox)(form, "editDestinatario"), "Verdi")
+                       ' Saved while the database is moved away, the recipient stays on the form to be saved again.
+                       File.Move("C:/Allstore/archivio.mdb", "C:/Allstore/archivio.bak")
+                       Assert.Equal(2, Answering(Sub() Press(Find(Of Button)(form, "btnSalva")), "Yes").Count)
+                       File.Move("C:/Allstore/archivio.bak", "C:/Allstore/archivio.mdb")
                        Answering(Sub() Press(Find(Of Button)(form, "btnSalva")), "Yes")
                        form.Close()
                        Dim search As New Form11
