@@ -58,6 +58,9 @@ Public Class DataForm6
             Try 'salvataggio dataset
                 Me.UpdateDataSet()
             Catch exc As Exception
+                ' The record stays on the form, to be saved again.
+                MsgBox(exc.Message)
+                Exit Sub
             End Try
             obja150_PositionChanged()
 

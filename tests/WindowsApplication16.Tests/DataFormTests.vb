@@ -78,6 +78,12 @@ Public Class AddTests
                            TypeInto(Find(Of TextBox)(form, "editOggetto"), "Lettera " & reply)
                            ' As "Locazione File" does: the path is set by code, the box never has the focus.
                            Find(Of TextBox)(form, "editLocazione").Text = "C:\doc\" & reply & ".txt"
+                           If reply = "Yes" Then
+                               ' Saved while the database is moved away, the record stays on the form to be saved again.
+                               File.Move("C:/Allstore/archivio.mdb", "C:/Allstore/archivio.bak")
+                               Assert.NotEqual("Continuare ad aggiungere", Assert.Single(Answering(Sub() Press(Find(Of Button)(form, "btnUpdate")))))
+                               File.Move("C:/Allstore/archivio.bak", "C:/Allstore/archivio.mdb")
+                           End If
                            Assert.Equal(New String() {"Continuare ad aggiungere"}, Answering(Sub() Press(Find(Of Button)(form, "btnUpdate")), reply))
                        Next
                        Assert.True(form.IsDisposed)
