@@ -52,6 +52,10 @@ Public Class DataForm20
                 UpdateDataSet()
             Catch ex As Exception
                 MessageBox.Show(ex.Message)
+                ' The database kept the row, so it comes back and no deletion is announced.
+                Me.obja9.RejectChanges()
+                Me.obja9_PositionChanged()
+                Exit Sub
             End Try
             Me.obja9_PositionChanged()
             'controlla se ci sono ancora record da cancellare

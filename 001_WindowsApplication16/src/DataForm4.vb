@@ -73,6 +73,10 @@ Public Class DataForm4
 
                 Catch excep As Exception
                     MessageBox.Show(excep.Message)
+                    ' The database kept the record, so it comes back and no deletion is announced.
+                    obja12.RejectChanges()
+                    obja12_PositionChanged()
+                    Exit Sub
                 End Try
                 obja12_PositionChanged()
             End If

@@ -47,6 +47,10 @@ Public Class DataForm80
                 Me.UpdateDataSet()
             Catch exp As Exception
                 MessageBox.Show(exp.Message)
+                ' The database kept the row, so it comes back and no deletion is announced.
+                obja10.RejectChanges()
+                Me.obja10_PositionChanged()
+                Exit Sub
             End Try
             Me.obja10_PositionChanged()
             Try

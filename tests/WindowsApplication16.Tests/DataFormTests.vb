@@ -149,6 +149,12 @@ Public Class DeleteTests
                        Dim form As New DataForm80
                        Answering(Sub() form.Show())
                        Dim elimina As Button = Find(Of Button)(form, "btnDelete")
+                       ' A deletion that the database moved away does not take is not announced, and the recipient stays.
+                       File.Move("C:/Allstore/archivio.mdb", "C:/Allstore/archivio.bak")
+                       Assert.Equal(2, Answering(Sub() Press(elimina), "Yes").Count)
+                       File.Move("C:/Allstore/archivio.bak", "C:/Allstore/archivio.mdb")
+                       Assert.EndsWith(" di  2", Find(Of Label)(form, "lblNavLocation").Text)
+                       Press(Find(Of Button)(form, "btnNavFirst"))
                        Answering(Sub() Press(elimina), "Yes")
                        Assert.Equal(New String() {"Rossi"}, Sql("SELECT Destinatario FROM Destinatario"))
                        Assert.Equal(New String() {"Rossi", "Rossi"}, Sql("SELECT Destinatario FROM Archivio"))
