@@ -3,8 +3,8 @@
 # out so that MONO_IOMAP=all finds the program's own paths C:\Allstore\... under it.
 set -euo pipefail
 cd "$(dirname "$0")"
-dotnet build 001_WindowsApplication16/src -c Release -nologo -v q
-out=001_WindowsApplication16/src/bin/Release/net48
+dotnet build src/WindowsApplication16 -c Release -nologo -v q
+out=src/WindowsApplication16/bin/Release/net48
 allstore="run/C:/Allstore"
 mkdir -p "$allstore/bin"
 for file in "$out"/*; do
@@ -14,7 +14,7 @@ for file in "$out"/*; do
     fi
 done
 for db in archivio db2; do
-    [ -f "$allstore/$db.mdb" ] || sqlite3 "$allstore/$db.mdb" < "001_WindowsApplication16/src/$db.sql"
+    [ -f "$allstore/$db.mdb" ] || sqlite3 "$allstore/$db.mdb" < "src/WindowsApplication16/$db.sql"
 done
 cd run
 MONO_IOMAP=all exec mono "C:/Allstore/bin/WindowsApplication16.exe"
