@@ -20,7 +20,7 @@ namespace WindowsApplication16
     [DesignerCategory("code"), DebuggerStepThrough, Serializable, ToolboxItem(true)]
     public class DataSet16 : DataSet
     {
-        private _TableDataTable table_Table;
+        private Tabella1DataTable tableTabella1;
 
         public DataSet16()
         {
@@ -41,7 +41,7 @@ namespace WindowsApplication16
                 set.ReadXmlSchema(new XmlTextReader(new StringReader(xmlSchema)));
                 if (set.Tables["Tabella1"] != null)
                 {
-                    this.Tables.Add(new _TableDataTable(set.Tables["Tabella1"]));
+                    this.Tables.Add(new Tabella1DataTable(set.Tables["Tabella1"]));
                 }
                 this.DataSetName = set.DataSetName;
                 this.Prefix = set.Prefix;
@@ -89,18 +89,18 @@ namespace WindowsApplication16
             this.Locale = new CultureInfo("it-IT");
             this.CaseSensitive = false;
             this.EnforceConstraints = true;
-            this.table_Table = new _TableDataTable();
-            this.Tables.Add(this.table_Table);
+            this.tableTabella1 = new Tabella1DataTable();
+            this.Tables.Add(this.tableTabella1);
         }
 
         internal void InitVars()
         {
             // The cast throws if a plain DataTable named "Tabella1" was added in place of the typed
             // one.
-            this.table_Table = (_TableDataTable) this.Tables["Tabella1"];
-            if (this.table_Table != null)
+            this.tableTabella1 = (Tabella1DataTable) this.Tables["Tabella1"];
+            if (this.tableTabella1 != null)
             {
-                this.table_Table.InitVars();
+                this.tableTabella1.InitVars();
             }
         }
 
@@ -126,7 +126,7 @@ namespace WindowsApplication16
             // the typed field null.
             if (set.Tables["Tabella1"] != null)
             {
-                this.Tables.Add(new _TableDataTable(set.Tables["Tabella1"]));
+                this.Tables.Add(new Tabella1DataTable(set.Tables["Tabella1"]));
             }
             this.DataSetName = set.DataSetName;
             this.Prefix = set.Prefix;
@@ -148,11 +148,11 @@ namespace WindowsApplication16
         }
 
         [DesignerSerializationVisibility(DesignerSerializationVisibility.Content), Browsable(false)]
-        public _TableDataTable Tabella1
+        public Tabella1DataTable Tabella1
         {
             get
             {
-                return this.table_Table;
+                return this.tableTabella1;
             }
         }
 
@@ -178,82 +178,82 @@ namespace WindowsApplication16
             }
         }
 
-        public delegate void _TableRowChangeEventHandler(object sender, _TableRowChangeEvent e);
+        public delegate void Tabella1RowChangeEventHandler(object sender, Tabella1RowChangeEvent e);
 
         [DebuggerStepThrough]
-        public class _TableDataTable : DataTable, IEnumerable
+        public class Tabella1DataTable : DataTable, IEnumerable
         {
-            private _TableRowChangeEventHandler _TableRowDeletingEvent;
-            private _TableRowChangeEventHandler _TableRowChangingEvent;
-            private _TableRowChangeEventHandler _TableRowChangedEvent;
-            private _TableRowChangeEventHandler _TableRowDeletedEvent;
+            private Tabella1RowChangeEventHandler Tabella1RowDeletingEvent;
+            private Tabella1RowChangeEventHandler Tabella1RowChangingEvent;
+            private Tabella1RowChangeEventHandler Tabella1RowChangedEvent;
+            private Tabella1RowChangeEventHandler Tabella1RowDeletedEvent;
             private DataColumn columnrest;
             private DataColumn columnID;
 
-            public virtual event _TableRowChangeEventHandler _TableRowChanged
+            public virtual event Tabella1RowChangeEventHandler Tabella1RowChanged
             {
                 // Synchronized accessors lock the instance so concurrent subscribe and unsubscribe
                 // calls do not lose a handler.
                 [MethodImpl(MethodImplOptions.Synchronized)]
                 add
                 {
-                    this._TableRowChangedEvent = (_TableRowChangeEventHandler) Delegate.Combine(this._TableRowChangedEvent, value);
+                    this.Tabella1RowChangedEvent = (Tabella1RowChangeEventHandler) Delegate.Combine(this.Tabella1RowChangedEvent, value);
                 }
                 [MethodImpl(MethodImplOptions.Synchronized)]
                 remove
                 {
-                    this._TableRowChangedEvent = (_TableRowChangeEventHandler) Delegate.Remove(this._TableRowChangedEvent, value);
+                    this.Tabella1RowChangedEvent = (Tabella1RowChangeEventHandler) Delegate.Remove(this.Tabella1RowChangedEvent, value);
                 }
             }
 
-            public virtual event _TableRowChangeEventHandler _TableRowChanging
+            public virtual event Tabella1RowChangeEventHandler Tabella1RowChanging
             {
                 [MethodImpl(MethodImplOptions.Synchronized)]
                 add
                 {
-                    this._TableRowChangingEvent = (_TableRowChangeEventHandler) Delegate.Combine(this._TableRowChangingEvent, value);
+                    this.Tabella1RowChangingEvent = (Tabella1RowChangeEventHandler) Delegate.Combine(this.Tabella1RowChangingEvent, value);
                 }
                 [MethodImpl(MethodImplOptions.Synchronized)]
                 remove
                 {
-                    this._TableRowChangingEvent = (_TableRowChangeEventHandler) Delegate.Remove(this._TableRowChangingEvent, value);
+                    this.Tabella1RowChangingEvent = (Tabella1RowChangeEventHandler) Delegate.Remove(this.Tabella1RowChangingEvent, value);
                 }
             }
 
-            public virtual event _TableRowChangeEventHandler _TableRowDeleted
+            public virtual event Tabella1RowChangeEventHandler Tabella1RowDeleted
             {
                 [MethodImpl(MethodImplOptions.Synchronized)]
                 add
                 {
-                    this._TableRowDeletedEvent = (_TableRowChangeEventHandler) Delegate.Combine(this._TableRowDeletedEvent, value);
+                    this.Tabella1RowDeletedEvent = (Tabella1RowChangeEventHandler) Delegate.Combine(this.Tabella1RowDeletedEvent, value);
                 }
                 [MethodImpl(MethodImplOptions.Synchronized)]
                 remove
                 {
-                    this._TableRowDeletedEvent = (_TableRowChangeEventHandler) Delegate.Remove(this._TableRowDeletedEvent, value);
+                    this.Tabella1RowDeletedEvent = (Tabella1RowChangeEventHandler) Delegate.Remove(this.Tabella1RowDeletedEvent, value);
                 }
             }
 
-            public virtual event _TableRowChangeEventHandler _TableRowDeleting
+            public virtual event Tabella1RowChangeEventHandler Tabella1RowDeleting
             {
                 [MethodImpl(MethodImplOptions.Synchronized)]
                 add
                 {
-                    this._TableRowDeletingEvent = (_TableRowChangeEventHandler) Delegate.Combine(this._TableRowDeletingEvent, value);
+                    this.Tabella1RowDeletingEvent = (Tabella1RowChangeEventHandler) Delegate.Combine(this.Tabella1RowDeletingEvent, value);
                 }
                 [MethodImpl(MethodImplOptions.Synchronized)]
                 remove
                 {
-                    this._TableRowDeletingEvent = (_TableRowChangeEventHandler) Delegate.Remove(this._TableRowDeletingEvent, value);
+                    this.Tabella1RowDeletingEvent = (Tabella1RowChangeEventHandler) Delegate.Remove(this.Tabella1RowDeletingEvent, value);
                 }
             }
 
-            internal _TableDataTable() : base("Tabella1")
+            internal Tabella1DataTable() : base("Tabella1")
             {
                 this.InitClass();
             }
 
-            internal _TableDataTable(DataTable table) : base(table.TableName)
+            internal Tabella1DataTable(DataTable table) : base(table.TableName)
             {
                 // Case sensitivity, locale and namespace are copied only where the source table
                 // differs from its data set, so a table that matches its data set keeps inheriting
@@ -275,20 +275,18 @@ namespace WindowsApplication16
                 this.DisplayExpression = table.DisplayExpression;
             }
 
-            public void Add_TableRow(_TableRow row)
+            public void AddTabella1Row(Tabella1Row row)
             {
                 this.Rows.Add(row);
             }
 
-            public _TableRow Add_TableRow(string rest)
+            public Tabella1Row AddTabella1Row(string rest)
             {
-                _TableRow row;
-                _TableRow row2 = (_TableRow) this.NewRow();
+                Tabella1Row row = (Tabella1Row) this.NewRow();
                 // The ID slot is left null so the AutoIncrement column fills in the next number
                 // when the row is added; only the text value comes from the caller.
-                row2.ItemArray = new object[] { rest, null };
-                this.Rows.Add(row2);
-                row = row2;
+                row.ItemArray = new object[] { rest, null };
+                this.Rows.Add(row);
                 return row;
             }
 
@@ -296,9 +294,9 @@ namespace WindowsApplication16
             {
                 // The cloned schema needs its column fields bound again, as they are not carried
                 // over by the base clone.
-                _TableDataTable local1 = (_TableDataTable) base.Clone();
-                local1.InitVars();
-                return local1;
+                Tabella1DataTable table = (Tabella1DataTable) base.Clone();
+                table.InitVars();
+                return table;
             }
 
             /// <summary>
@@ -307,16 +305,16 @@ namespace WindowsApplication16
             /// </summary>
             protected override DataTable CreateInstance()
             {
-                return new _TableDataTable();
+                return new Tabella1DataTable();
             }
 
             /// <summary>
             /// Returns null when no row has this ID; duplicates cannot exist because ID is the
             /// unique primary key.
             /// </summary>
-            public _TableRow FindByID(int ID)
+            public Tabella1Row FindByID(int ID)
             {
-                return (_TableRow) this.Rows.Find(new object[] { ID });
+                return (Tabella1Row) this.Rows.Find(new object[] { ID });
             }
 
             public IEnumerator GetEnumerator()
@@ -326,7 +324,7 @@ namespace WindowsApplication16
 
             protected override Type GetRowType()
             {
-                return typeof(_TableRow);
+                return typeof(Tabella1Row);
             }
 
             internal void InitVars()
@@ -353,14 +351,14 @@ namespace WindowsApplication16
                 this.columnID.Unique = true;
             }
 
-            public _TableRow New_TableRow()
+            public Tabella1Row NewTabella1Row()
             {
-                return (_TableRow) this.NewRow();
+                return (Tabella1Row) this.NewRow();
             }
 
             protected override DataRow NewRowFromBuilder(DataRowBuilder builder)
             {
-                return new _TableRow(builder);
+                return new Tabella1Row(builder);
             }
 
             /// <summary>
@@ -370,38 +368,38 @@ namespace WindowsApplication16
             protected override void OnRowChanged(DataRowChangeEventArgs e)
             {
                 base.OnRowChanged(e);
-                if (this._TableRowChangedEvent != null)
+                if (this.Tabella1RowChangedEvent != null)
                 {
                     // The cast assumes every row in this table was created through
                     // NewRowFromBuilder as a typed row.
-                    this._TableRowChangedEvent(this, new _TableRowChangeEvent((_TableRow) e.Row, e.Action));
+                    this.Tabella1RowChangedEvent(this, new Tabella1RowChangeEvent((Tabella1Row) e.Row, e.Action));
                 }
             }
 
             protected override void OnRowChanging(DataRowChangeEventArgs e)
             {
                 base.OnRowChanging(e);
-                if (this._TableRowChangingEvent != null)
+                if (this.Tabella1RowChangingEvent != null)
                 {
-                    this._TableRowChangingEvent(this, new _TableRowChangeEvent((_TableRow) e.Row, e.Action));
+                    this.Tabella1RowChangingEvent(this, new Tabella1RowChangeEvent((Tabella1Row) e.Row, e.Action));
                 }
             }
 
             protected override void OnRowDeleted(DataRowChangeEventArgs e)
             {
                 base.OnRowDeleted(e);
-                if (this._TableRowDeletedEvent != null)
+                if (this.Tabella1RowDeletedEvent != null)
                 {
-                    this._TableRowDeletedEvent(this, new _TableRowChangeEvent((_TableRow) e.Row, e.Action));
+                    this.Tabella1RowDeletedEvent(this, new Tabella1RowChangeEvent((Tabella1Row) e.Row, e.Action));
                 }
             }
 
             protected override void OnRowDeleting(DataRowChangeEventArgs e)
             {
                 base.OnRowDeleting(e);
-                if (this._TableRowDeletingEvent != null)
+                if (this.Tabella1RowDeletingEvent != null)
                 {
-                    this._TableRowDeletingEvent(this, new _TableRowChangeEvent((_TableRow) e.Row, e.Action));
+                    this.Tabella1RowDeletingEvent(this, new Tabella1RowChangeEvent((Tabella1Row) e.Row, e.Action));
                 }
             }
 
@@ -409,7 +407,7 @@ namespace WindowsApplication16
             /// Rows.Remove takes the row out of the table at once, unlike Delete, so it is not kept
             /// for a later AcceptChanges or RejectChanges.
             /// </summary>
-            public void Remove_TableRow(_TableRow row)
+            public void RemoveTabella1Row(Tabella1Row row)
             {
                 this.Rows.Remove(row);
             }
@@ -423,12 +421,12 @@ namespace WindowsApplication16
                 }
             }
 
-            public _TableRow this[int index]
+            public Tabella1Row this[int index]
             {
                 get
                 {
                     // Index is a position in Rows, not an ID; out-of-range values throw.
-                    return (_TableRow) this.Rows[index];
+                    return (Tabella1Row) this.Rows[index];
                 }
             }
 
@@ -450,27 +448,27 @@ namespace WindowsApplication16
         }
 
         [DebuggerStepThrough]
-        public class _TableRow : DataRow
+        public class Tabella1Row : DataRow
         {
-            private _TableDataTable table_Table;
+            private Tabella1DataTable tableTabella1;
 
-            internal _TableRow(DataRowBuilder rb) : base(rb)
+            internal Tabella1Row(DataRowBuilder rb) : base(rb)
             {
                 // The owning table is cached here so the accessors can reach its column objects
                 // without casting each time.
-                this.table_Table = (_TableDataTable) this.Table;
+                this.tableTabella1 = (Tabella1DataTable) this.Table;
             }
 
             public bool IsrestNull()
             {
-                return this.IsNull(this.table_Table.restColumn);
+                return this.IsNull(this.tableTabella1.restColumn);
             }
 
             public void SetrestNull()
             {
                 // Setting DBNull is the only way to clear the text, because the typed setter takes
                 // a string.
-                this[this.table_Table.restColumn] = RuntimeHelpers.GetObjectValue(Convert.DBNull);
+                this[this.tableTabella1.restColumn] = Convert.DBNull;
             }
 
             public int ID
@@ -479,11 +477,11 @@ namespace WindowsApplication16
                 {
                     // Reading ID on a row whose value is DBNull throws, since the conversion to
                     // int cannot handle it.
-                    return IntegerType.FromObject(this[this.table_Table.IDColumn]);
+                    return IntegerType.FromObject(this[this.tableTabella1.IDColumn]);
                 }
                 set
                 {
-                    this[this.table_Table.IDColumn] = value;
+                    this[this.tableTabella1.IDColumn] = value;
                 }
             }
 
@@ -495,34 +493,33 @@ namespace WindowsApplication16
                     {
                         // A DBNull value fails the string conversion, and that failure is rethrown
                         // as StrongTypingException; check IsrestNull first.
-                        return StringType.FromObject(this[this.table_Table.restColumn]);
+                        return StringType.FromObject(this[this.tableTabella1.restColumn]);
                     }
-                    catch (InvalidCastException exception1)
+                    catch (InvalidCastException exception)
                     {
                         // Records the error for the Visual Basic runtime's Err object before
                         // rethrowing.
-                        ProjectData.SetProjectError(exception1);
-                        InvalidCastException exception = exception1;
+                        ProjectData.SetProjectError(exception);
                         throw new StrongTypingException("Impossibile ottenere un valore perché è DBNull.", exception);
                     }
                 }
                 set
                 {
-                    this[this.table_Table.restColumn] = value;
+                    this[this.tableTabella1.restColumn] = value;
                 }
             }
         }
 
         [DebuggerStepThrough]
-        public class _TableRowChangeEvent : EventArgs
+        public class Tabella1RowChangeEvent : EventArgs
         {
             /// <summary>
             /// Carries the typed row and the action that triggered the row event.
             /// </summary>
-            private DataSet16._TableRow eventRow;
+            private DataSet16.Tabella1Row eventRow;
             private DataRowAction eventAction;
 
-            public _TableRowChangeEvent(DataSet16._TableRow row, DataRowAction action)
+            public Tabella1RowChangeEvent(DataSet16.Tabella1Row row, DataRowAction action)
             {
                 this.eventRow = row;
                 this.eventAction = action;
@@ -536,7 +533,7 @@ namespace WindowsApplication16
                 }
             }
 
-            public DataSet16._TableRow Row
+            public DataSet16.Tabella1Row Row
             {
                 get
                 {
