@@ -92,8 +92,7 @@ namespace WindowsApplication16
         /// </summary>
         private bool ShouldSerializeDestinatario()
         {
-            bool flag = false;
-            return flag;
+            return false;
         }
 
         /// <summary>
@@ -184,14 +183,12 @@ namespace WindowsApplication16
         /// </summary>
         protected override bool ShouldSerializeRelations()
         {
-            bool flag = false;
-            return flag;
+            return false;
         }
 
         protected override bool ShouldSerializeTables()
         {
-            bool flag = false;
-            return flag;
+            return false;
         }
 
         [Browsable(false), DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
