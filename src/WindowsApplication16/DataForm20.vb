@@ -210,7 +210,7 @@ Public Class DataForm20
 
 #End Region
 
-    Private Sub DataForm2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DataForm20_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim res As Integer
         Try

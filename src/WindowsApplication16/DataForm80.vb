@@ -165,7 +165,7 @@ Public Class DataForm80
         End Try
     End Sub
 
-    Private Sub DataForm3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub DataForm80_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim anuario As Integer
         Try
             anuario = OleDbDataAdapter1.Fill(DataSet121, "Destinatario")
